@@ -39,7 +39,7 @@ Partial Public Class Form1
 
     Dim sDefaultGoal
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         If Not IO.File.Exists("data.txt") Then
@@ -130,6 +130,18 @@ Partial Public Class Form1
         Next
     End Sub
 
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim b As Button = CType(sender, Button)
+
+        ' Day marks are images 0 to 7; the images after them belong to the toolbar.
+        b.ImageIndex = (b.ImageIndex + 1) Mod 8
+        If b.ImageIndex <> 0 Then
+            b.Text = vbNullString
+        Else
+            b.Text = b.Tag
+        End If
+    End Sub
 
     Private Function LoadScores(Optional ByVal pInit As Boolean = False) As Integer
         Dim result As Integer = 0, meh As String = Nothing
