@@ -143,6 +143,55 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
+        ' The shown year as LoadScores reads it: the year, then per month a "|" and one digit per day.
+        Dim aMonth(12) As String
+        aMonth(0) = lblYear.Text
+        For Each c As Control In pnlMain.Controls
+            If TypeOf c Is Panel Then
+                Dim aDay(31) As String
+                For Each b As Control In c.Controls
+                    If TypeOf (b) Is Button Then
+                        aDay(b.Tag) = CType(b, Button).ImageIndex
+                    End If
+                Next
+                aMonth(c.Tag) = Join(aDay, "")
+            End If
+        Next
+
+        ' The first line of the year is replaced, as LoadScores reads only that one; other years stay.
+        Dim sAll As String = IO.File.ReadAllText("data.txt")
+        Dim aLine As String() = Split(sAll, vbCrLf)
+        Dim i As Integer = Array.FindIndex(aLine, Function(sLine As String) sLine.StartsWith(lblYear.Text))
+        If i >= 0 Then
+            aLine(i) = Join(aMonth, "|")
+            sAll = Join(aLine, vbCrLf)
+        ElseIf Len(sAll) = 0 Then
+            sAll = Join(aMonth, "|")
+        Else
+            sAll &= vbCrLf & Join(aMonth, "|")
+        End If
+        IO.File.WriteAllText("data.txt", sAll)
+    End Sub
+
+    Private Sub mnuNextyear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNextyear.Click, btnNext.Click
+        lblYear.Text = CInt(lblYear.Text) + 1
+        LoadScores()
+    End Sub
+
+    Private Sub mnuLastYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLastYear.Click, btnPrevious.Click
+        lblYear.Text = CInt(lblYear.Text) - 1
+        LoadScores()
+    End Sub
+
+    Private Sub mnuClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClear.Click
+        ClearScores()
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+
     Private Function LoadScores(Optional ByVal pInit As Boolean = False) As Integer
         Dim result As Integer = 0, meh As String = Nothing
         ' Clearing first resets days that the file no longer marks.
