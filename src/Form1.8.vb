@@ -192,6 +192,24 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click, mnuGoal.Click, lblGoal.Click
+        Dim sGoal As String = InputBox("Goal Statement", Application.ProductName, lblGoal.Text)
+        ' An empty answer, or Cancel, keeps the goal.
+        If Len(sGoal) <> 0 Then
+            lblGoal.Text = sGoal
+            My.Settings.Goal = sGoal
+            My.Settings.Save()
+        End If
+    End Sub
+
+    Private Sub btnQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuote.Click
+        GetQuote()
+    End Sub
+
+    Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click, mnuAbout.Click
+        MsgBox(Application.ProductName & " " & Application.ProductVersion, MsgBoxStyle.Information)
+    End Sub
+
     Private Function LoadScores(Optional ByVal pInit As Boolean = False) As Integer
         Dim result As Integer = 0, meh As String = Nothing
         ' Clearing first resets days that the file no longer marks.
