@@ -160,16 +160,17 @@ Partial Public Class Form1
         Next
 
         ' The first line of the year is replaced, as LoadScores reads only that one; other years stay.
+        Dim sYearLine As String = Join(aMonth, "|")
         Dim sAll As String = IO.File.ReadAllText("data.txt")
         Dim aLine As String() = Split(sAll, vbCrLf)
         Dim i As Integer = Array.FindIndex(aLine, Function(sLine As String) sLine.StartsWith(lblYear.Text))
         If i >= 0 Then
-            aLine(i) = Join(aMonth, "|")
+            aLine(i) = sYearLine
             sAll = Join(aLine, vbCrLf)
         ElseIf Len(sAll) = 0 Then
-            sAll = Join(aMonth, "|")
+            sAll = sYearLine
         Else
-            sAll &= vbCrLf & Join(aMonth, "|")
+            sAll &= vbCrLf & sYearLine
         End If
         IO.File.WriteAllText("data.txt", sAll)
     End Sub
