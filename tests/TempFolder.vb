@@ -6,7 +6,7 @@ Public MustInherit Class TempFolder
     Implements IDisposable
 
     Private ReadOnly sOldDir As String = IO.Directory.GetCurrentDirectory()
-    Protected ReadOnly sDir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly sDir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
 
     Protected Sub New()
         IO.Directory.CreateDirectory(sDir)
