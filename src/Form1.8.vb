@@ -71,12 +71,12 @@ Partial Public Class Form1
 
         Dim r As New Random
         Dim t As IO.TextReader = IO.File.OpenText("quotes.txt")
-        Dim aQuotes() As String = Split(t.ReadToEnd, vbCrLf)
+        ' Line breaks that end the file leave no empty entry to pick.
+        Dim aQuotes() As String = Split(t.ReadToEnd.TrimEnd(ControlChars.Cr, ControlChars.Lf), vbCrLf)
         t.Close()
 
-        ' Random.Next excludes its upper bound, so the entry at UBound is never picked; a one-line
-        ' file still yields index 0.
-        Dim sQuote As String = aQuotes(r.Next(0, UBound(aQuotes)))
+        ' Random.Next excludes its upper bound, so UBound + 1 lets every line be picked.
+        Dim sQuote As String = aQuotes(r.Next(0, UBound(aQuotes) + 1))
         ' Each quote line needs at least three "|" fields (text, author, tag), or the indexing
         ' below throws.
         Dim aQuoteData As String() = Split(sQuote, "|")

@@ -51,6 +51,14 @@ Public Class DialogTests
         IO.File.WriteAllText("quotes.txt", sQuotes)
         f.btnQuote.PerformClick()
         Assert.Contains(vbCrLf & f.lblQuote.Text & "|" & f.lblAuthor.Text & "|", vbCrLf & sQuotes)
+
+        ' The last quote is shown too when no line break ends the file.
+        IO.File.WriteAllText("quotes.txt", "One|Ann|a" & vbCrLf & "Two|Bob|b")
+        For i As Integer = 1 To 50
+            f.btnQuote.PerformClick()
+            If f.lblQuote.Text = "Two" Then Exit For
+        Next
+        Assert.Equal("Two", f.lblQuote.Text)
     End Sub
 
     <Fact>
