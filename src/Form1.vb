@@ -120,9 +120,9 @@ Partial Public Class Form1
                         End If
 
                         If blYearMatches AndAlso bMonthMatches AndAlso bDayMatches Then
-                            CType(b, Button).BackColor = Color.Orange
+                            b.BackColor = Color.Orange
                         Else
-                            CType(b, Button).BackColor = Color.Transparent
+                            b.BackColor = Color.Transparent
                         End If
                     End If
                 Next
@@ -212,7 +212,7 @@ Partial Public Class Form1
     End Sub
 
     Private Function LoadScores(Optional ByVal pInit As Boolean = False) As Integer
-        Dim result As Integer = 0, meh As String = Nothing
+        Dim result As Integer = 0, sMark As String = Nothing
         ' Clearing first resets days that the file no longer marks.
         ClearScores(pInit)
 
@@ -225,7 +225,6 @@ Partial Public Class Form1
 
         ' Only CRLF separates lines; a file saved with bare LF reads as one line.
         Dim aLine As String() = Split(t.ReadToEnd, vbCrLf)
-        Dim sPlain As String
 
         t.Close()
 
@@ -234,12 +233,7 @@ Partial Public Class Form1
             ' number, one digit per day. For example, "…|1101" in field 1 marks January 1, 2 and 4
             ' with image 1 and leaves January 3 at image 0.
             If aLine(i).StartsWith(lblYear.Text) Then
-                sPlain = aLine(i)
-
-                Dim sYear() As String
-
-
-                sYear = Split(sPlain, "|")
+                Dim aMonth() As String = Split(aLine(i), "|")
 
                 For Each c As Control In pnlMain.Controls
                     If TypeOf c Is Panel Then
@@ -247,19 +241,19 @@ Partial Public Class Form1
                             If TypeOf (b) Is Button Then
                                 ' Months missing from the line, or days past the end of a short
                                 ' field, keep the cleared state set by ClearScores.
-                                If c.Tag <= UBound(sYear) AndAlso b.Tag - 1 < sYear(c.Tag).Length Then
-                                    meh = sYear(c.Tag)(b.Tag - 1)
+                                If c.Tag <= UBound(aMonth) AndAlso b.Tag - 1 < aMonth(c.Tag).Length Then
+                                    sMark = aMonth(c.Tag)(b.Tag - 1)
                                 Else
-                                    meh = Nothing
+                                    sMark = Nothing
                                 End If
 
-                                If Len(meh) <> 0 Then
+                                If Len(sMark) <> 0 Then
                                     ' This counts every day with a stored digit, including zeros,
                                     ' so any saved entry for the year stops the timer.
                                     result += 1
 
-                                    CType(b, Button).ImageIndex = CInt(meh)
-                                    If meh <> 0 Then
+                                    CType(b, Button).ImageIndex = CInt(sMark)
+                                    If sMark <> 0 Then
                                         b.Text = vbNullString
                                     Else
                                         b.Text = b.Tag
